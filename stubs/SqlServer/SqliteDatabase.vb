@@ -187,8 +187,12 @@ Public Class SqliteDatabase
         Return Convert.ToString(value, invariant)
     End Function
 
-    ''' <summary>Drops the qualifiers that SQL Server takes and SQLite does not.</summary>
+    ''' <summary>
+    ''' Drops the qualifiers that SQL Server takes and SQLite does not, and turns T-SQL's
+    ''' "Alias = CASE … END" in a select list into "CASE … END AS Alias".
+    ''' </summary>
     Private Shared Function DropQualifiers(sql As String) As String
+        sql = Regex.Replace(sql, ",\s*(\w+)\s*=\s*(CASE\b.*?\bEND)\b", ", $2 AS $1", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         Return Regex.Replace(sql, "(\[WIC\]\.)?(\[dbo\]|\bdbo)\.", String.Empty, RegexOptions.IgnoreCase)
     End Function
 
