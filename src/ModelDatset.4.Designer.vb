@@ -4,6 +4,12 @@ Option Explicit On
 Partial Public Class ModelDatset
     Inherits Global.System.Data.DataSet
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub ProdContainerModelRowChangeEventHandler(ByVal sender As Object, ByVal e As ProdContainerModelRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub ParticipantProfileRowChangeEventHandler(ByVal sender As Object, ByVal e As ParticipantProfileRowChangeEvent)
+    
     Partial Public Class ProdContainerModelDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -422,12 +428,6 @@ Partial Public Class ModelDatset
             Me.tableUPCRebateRateModel = CType(Me.Table,UPCRebateRateModelDataTable)
         End Sub
     End Class
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-    Public Delegate Sub ProdContainerModelRowChangeEventHandler(ByVal sender As Object, ByVal e As ProdContainerModelRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-    Public Delegate Sub ParticipantProfileRowChangeEventHandler(ByVal sender As Object, ByVal e As ParticipantProfileRowChangeEvent)
     
     '''<summary>
     '''Row event argument class
