@@ -15,11 +15,7 @@ Public Class FoodManagementDataUtilityTests
 
     <Fact>
     Public Sub RequestToSendDPandDPPGMarksPricesOnlyWithPricing()
-        Dim stamp = Date.Now
-        Dim dp = Guid.NewGuid()
-        Dim now = DateTimeOffset.Now
-        db.Execute("INSERT INTO DetailProduct (ID, PCon_ID, Description, GenericIn, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt, HidePricesFromVendorIn, EffectiveDt, EndDt, SentIn) VALUES (@p0, @p1, 'Milk', 0, @p1, @p2, @p1, @p2, 0, @p3, @p3, 1)", dp, Guid.NewGuid(), stamp, now)
-        db.Execute("INSERT INTO DetailProductPeerGroup (ID, DP_ID, PG_ID, PriceAmt, Factor, InsertDt, InsertStfpID, ModifyDt, ModifyStfpID, EffectiveDt, SentIn) VALUES (@p0, @p1, @p0, 1.5, 1, @p2, @p0, @p2, @p0, @p3, 1)", Guid.NewGuid(), dp, stamp, now)
+        db.AddDetailProduct("Milk", sent:=True)
 
         utility.RequestToSendDPandDPPG(False)
         Assert.False(CBool(db.Scalar("SELECT SentIn FROM DetailProduct")))
