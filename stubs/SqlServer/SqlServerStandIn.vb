@@ -81,12 +81,10 @@ Public Class SqlServerStandIn
                 If rpc Is Nothing Then
                     results = database.Execute(batch, New Dictionary(Of String, Object))
                 Else
-                    If rpc.Name = "sp_executesql" Then
-                        Dim statement = CStr(rpc.Parameters(0).Value)
-                        results = database.Execute(statement, rpc.Parameters.Skip(2).ToDictionary(Function(p) p.Key, Function(p) p.Value))
-                    Else
-                        results = database.ExecuteProcedure(rpc.Name, rpc.Parameters.ToDictionary(Function(p) p.Key, Function(p) p.Value))
-                    End If
+                    ' sp_executesql's first two parameters are the statement and its declarations.
+                    Dim text = rpc.Name = "sp_executesql"
+                    Dim parameters = rpc.Parameters.Skip(If(text, 2, 0)).ToDictionary(Function(p) p.Key, Function(p) p.Value)
+                    results = If(text, database.Execute(CStr(rpc.Parameters(0).Value), parameters), database.ExecuteProcedure(rpc.Name, parameters))
                 End If
             End SyncLock
         Catch ex As Exception

@@ -173,7 +173,7 @@ Public Class SqliteDatabase
         If value Is DBNull.Value Then Return value
         Dim invariant = CultureInfo.InvariantCulture
         Select Case column.Type
-            Case ColumnType.UniqueIdentifier : Return If(TypeOf value Is Byte(), New Guid(CType(value, Byte())), Guid.Parse(CStr(value)))
+            Case ColumnType.UniqueIdentifier : Return Guid.Parse(CStr(value))
             Case ColumnType.Bit : Return Convert.ToInt64(value, invariant) <> 0
             Case ColumnType.TinyInt : Return Convert.ToByte(value, invariant)
             Case ColumnType.SmallInt : Return Convert.ToInt16(value, invariant)
