@@ -993,16 +993,22 @@ Public Class FileTraceDataset
     
     Public Sub GetEmptyFileTrace()
         Dim da As FileTraceDatasetTableAdapters.FileTraceTableAdapter = New FileTraceDatasetTableAdapters.FileTraceTableAdapter()
-        da.GetEmptyFileTrace(Me.FileTrace)
-        da.Dispose
+        Try
+            da.GetEmptyFileTrace(Me.FileTrace)
+        Finally
+            da.Dispose
+        End Try
     End Sub
     
     Public Overridable Sub SaveFileTraceDataset()
         Dim da As FileTraceDatasetTableAdapters.FileTraceTableAdapter = New FileTraceDatasetTableAdapters.FileTraceTableAdapter()
-        Dim rows() As Global.System.Data.DataRow = Me.FileTrace.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-        da.Update(rows)
-        rows = Me.FileTrace.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added Or Global.System.Data.DataViewRowState.ModifiedCurrent)
-        da.Update(rows)
-        da.Dispose
+        Try
+            Dim rows() As Global.System.Data.DataRow = Me.FileTrace.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+            da.Update(rows)
+            rows = Me.FileTrace.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added Or Global.System.Data.DataViewRowState.ModifiedCurrent)
+            da.Update(rows)
+        Finally
+            da.Dispose
+        End Try
     End Sub
 End Class
