@@ -38,7 +38,7 @@ Public Class FoodDatasetTests
         Return (man, cpg, price, apl)
     End Function
 
-    ' J1: a fresh dataset loads the saved catalogue as typed rows whose relations resolve.
+    ' A fresh dataset loads the saved catalogue as typed rows whose relations resolve.
     <Fact>
     Public Sub GetFoodDataset_LoadsTheCatalogueWithItsRelations()
         Dim seed As New FoodDataset()
@@ -57,7 +57,7 @@ Public Class FoodDatasetTests
         Assert.Equal("Maker", ds.Manufacturer.FindByID(chain.Man.ID).Name)
     End Sub
 
-    ' J2: one save inserts the chain; a second save writes updates (FoodCategory and APL type through
+    ' One save inserts the chain; a second save writes updates (FoodCategory and APL type through
     ' their optimistic checks, on values their refresh SELECTs brought back) and deletes.
     <Fact>
     Public Sub SaveFoodDataset_InsertsUpdatesAndDeletesAcrossTheTables()
@@ -110,7 +110,7 @@ Public Class FoodDatasetTests
         Assert.Equal("ELSE", CStr(db.Scalar("SELECT APLTypeCd FROM DetailProductAPLType WHERE ID = @p0", chain.Apl.ID)))
     End Sub
 
-    ' J3: one detail product's rows load alone and save back; the pricing query reads every price.
+    ' One detail product's rows load alone and save back; the pricing query reads every price.
     <Fact>
     Public Sub FillDetailproduct_LoadsOneDetailProduct_AndSaveDetailProductWritesIt()
         Dim seed As New FoodDataset()

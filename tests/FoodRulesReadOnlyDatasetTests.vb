@@ -18,7 +18,7 @@ Public Class FoodRulesReadOnlyDatasetTests
                    Guid.NewGuid(), New Date(2024, 5, 1), True, False, 0.5D, 0.25D, effective, effective.AddYears(1))
     End Sub
 
-    ' J10: the dataset builds all its tables and relations; GetAllProdContainer fills the containers
+    ' The dataset builds all its tables and relations; GetAllProdContainer fills the containers
     ' as typed rows; a changed container and a deleted one are saved through Update.
     <Fact>
     Public Sub ProductContainersLoadAndSave()

@@ -8,7 +8,7 @@ Public Class ManufacturerDatasetTests
         Me.db = db
     End Sub
 
-    ' J4: manufacturers and rebate rates are saved through Update, loaded into a new dataset as
+    ' Manufacturers and rebate rates are saved through Update, loaded into a new dataset as
     ' typed rows, changed and saved again, and deleted; the direct Insert/Delete write and remove a rate.
     <Fact>
     Public Sub ManufacturersAndRebateRatesLoadAndSave()
