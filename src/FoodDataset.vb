@@ -34,26 +34,26 @@ Partial Public Class FoodDataset
 
         ' Select with DataViewRowState.Deleted returns only rows marked deleted, so this Update
         ' call issues deletes only. If nothing is selected, the table is left as it is.
-        Dim deletedRows() As DataRow = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        dpapltad.Update(deletedRows)
+        Dim rows() As DataRow = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        dpapltad.Update(rows)
 
-        deletedRows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        dppgad.Update(deletedRows)
+        rows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        dppgad.Update(rows)
 
         ' The DetailProduct delete comes after both child deletes, so no peer-group or APL-type
         ' row is left referring to it.
-        deletedRows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        dtad.Update(deletedRows)
+        rows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        dtad.Update(rows)
 
-        ' From here on deletedRows holds added and modified rows. The parent DetailProduct goes
-        ' first, so its children can be inserted against it.
-        deletedRows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        ' Added and modified rows follow. The parent DetailProduct goes first, so its children can
+        ' be inserted against it.
+        rows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         ' If an Update throws, the earlier passes stay written and the later passes never run.
-        dtad.Update(deletedRows)
-        deletedRows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        dppgad.Update(deletedRows)
-        deletedRows = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        dpapltad.Update(deletedRows)
+        dtad.Update(rows)
+        rows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        dppgad.Update(rows)
+        rows = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        dpapltad.Update(rows)
 
 
     End Sub
@@ -103,72 +103,70 @@ Partial Public Class FoodDataset
         Dim foodcatad As New FoodDatasetTableAdapters.FoodCategoryTableAdapter()
         Dim prodcontainerad As New FoodDatasetTableAdapters.ProdContainerTableAdapter()
         Dim containerpeergroupad As New FoodDatasetTableAdapters.ContainerPeerGroupTableAdapter()
-        ' Despite its name, detailproductapltd is the DetailProductPeerGroup adapter. The APL-type
-        ' adapter is foodgroupgad.
-        Dim detailproductapltd As New FoodDatasetTableAdapters.DetailProductPeerGroupTableAdapter()
+        Dim detailproductpeergroupad As New FoodDatasetTableAdapters.DetailProductPeerGroupTableAdapter()
         Dim manufacturerad As New FoodDatasetTableAdapters.ManufacturerTableAdapter()
         Dim detailproductad As New FoodDatasetTableAdapters.DetailProductTableAdapter()
         Dim productad As New FoodDatasetTableAdapters.ProductTableAdapter()
-        Dim foodgroupgad As New FoodDatasetTableAdapters.DetailProductAPLTypeTableAdapter()
+        Dim detailproductapltypead As New FoodDatasetTableAdapters.DetailProductAPLTypeTableAdapter()
 
-        Dim deletedRows() As System.Data.DataRow
+        Dim rows() As System.Data.DataRow
 
         ' This is the first delete, because DetailProductAPLType is the lowest child in the chain.
-        deletedRows = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        foodgroupgad.Update(deletedRows)
+        rows = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        detailproductapltypead.Update(rows)
 
-        deletedRows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        detailproductapltd.Update(deletedRows)
+        rows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        detailproductpeergroupad.Update(rows)
 
-        deletedRows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        detailproductad.Update(deletedRows)
+        rows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        detailproductad.Update(rows)
 
-        deletedRows = Me.ContainerPeerGroup.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        containerpeergroupad.Update(deletedRows)
+        rows = Me.ContainerPeerGroup.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        containerpeergroupad.Update(rows)
 
-        deletedRows = Me.ProdContainer.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        prodcontainerad.Update(deletedRows)
+        rows = Me.ProdContainer.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        prodcontainerad.Update(rows)
 
-        deletedRows = Me.Product.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        productad.Update(deletedRows)
+        rows = Me.Product.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        productad.Update(rows)
 
         ' FoodCategory is deleted last, after every row below it is gone.
-        deletedRows = Me.FoodCategory.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        foodcatad.Update(deletedRows)
+        rows = Me.FoodCategory.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        foodcatad.Update(rows)
 
 
         ' Inserts and updates start at FoodCategory, so each later table's new rows find their
         ' parent already present.
-        deletedRows = Me.FoodCategory.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        foodcatad.Update(deletedRows)
+        rows = Me.FoodCategory.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        foodcatad.Update(rows)
 
-        deletedRows = Me.Product.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        productad.Update(deletedRows)
+        rows = Me.Product.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        productad.Update(rows)
 
-        deletedRows = Me.ProdContainer.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        prodcontainerad.Update(deletedRows)
+        rows = Me.ProdContainer.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        prodcontainerad.Update(rows)
 
-        deletedRows = Me.ContainerPeerGroup.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        containerpeergroupad.Update(deletedRows)
+        rows = Me.ContainerPeerGroup.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        containerpeergroupad.Update(rows)
 
-        deletedRows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        detailproductad.Update(deletedRows)
+        rows = Me.DetailProduct.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        detailproductad.Update(rows)
 
-        deletedRows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        detailproductapltd.Update(deletedRows)
+        rows = Me.DetailProductPeerGroup.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        detailproductpeergroupad.Update(rows)
 
         ' DetailProductAPLType is the last table of the insert sweep because it depends on
         ' DetailProduct.
-        deletedRows = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        foodgroupgad.Update(deletedRows)
+        rows = Me.DetailProductAPLType.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        detailproductapltypead.Update(rows)
 
         ' Manufacturer rows are deleted only after every other table's inserts and updates have
         ' run. Manufacturer inserts follow straight after this delete.
-        deletedRows = Me.Manufacturer.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        manufacturerad.Update(deletedRows)
+        rows = Me.Manufacturer.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        manufacturerad.Update(rows)
 
-        deletedRows = Me.Manufacturer.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        manufacturerad.Update(deletedRows)
+        rows = Me.Manufacturer.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        manufacturerad.Update(rows)
 
     End Sub
 
