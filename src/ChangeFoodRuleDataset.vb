@@ -16,27 +16,27 @@ Partial Public Class ChangeFoodRuleDataset
     Public Overridable Sub SaveChangeFoodRuleDataset()
         Dim changeFoodRuleTableAdapter As New ChangeFoodRuleTableAdapter
         Dim changeFoodRuleProdContainerTableAdapter As New ChangeFoodRuleProdContainerTableAdapter
-        Dim deletedChangeFoodRuleRows() As DataRow
-        Dim changedChangeFoodRuleRows() As DataRow
+        Dim deletedRows() As DataRow
+        Dim changedRows() As DataRow
 
         ' Container deletions are sent first, so no container row still refers to a rule when that
         ' rule is deleted.
-        deletedChangeFoodRuleRows = _
+        deletedRows = _
          ChangeFoodRuleProdContainer.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        changeFoodRuleProdContainerTableAdapter.Update(deletedChangeFoodRuleRows)
+        changeFoodRuleProdContainerTableAdapter.Update(deletedRows)
 
-        deletedChangeFoodRuleRows = _
+        deletedRows = _
             ChangeFoodRule.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        changeFoodRuleTableAdapter.Update(deletedChangeFoodRuleRows)
+        changeFoodRuleTableAdapter.Update(deletedRows)
 
         ' Rules are added or updated before container rows, because each container row's CFR_ID
         ' must name a rule that already exists.
-        changedChangeFoodRuleRows = ChangeFoodRule.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        changeFoodRuleTableAdapter.Update(changedChangeFoodRuleRows)
+        changedRows = ChangeFoodRule.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        changeFoodRuleTableAdapter.Update(changedRows)
 
-        changedChangeFoodRuleRows = _
+        changedRows = _
             ChangeFoodRuleProdContainer.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        changeFoodRuleProdContainerTableAdapter.Update(changedChangeFoodRuleRows)
+        changeFoodRuleProdContainerTableAdapter.Update(changedRows)
     End Sub
 
 End Class
