@@ -28,8 +28,8 @@ Partial Public Class ModelDatset
         Dim fiRebateAdapter As FIRebateRateModelTableAdapter = New FIRebateRateModelTableAdapter
         fiRebateAdapter.GetFIRebateRateData(Me.FIRebateRateModel)
 
-        Dim detailProductAdapted As DetailProductModelTableAdapter = New DetailProductModelTableAdapter
-        detailProductAdapted.GetDetailProductData(Me.DetailProductModel)
+        Dim detailProductAdapter As DetailProductModelTableAdapter = New DetailProductModelTableAdapter
+        detailProductAdapter.GetDetailProductData(Me.DetailProductModel)
 
         Dim upcRebateAdapter As UPCRebateRateModelTableAdapter = New UPCRebateRateModelTableAdapter
         upcRebateAdapter.GetUPCRebateRateData(Me.UPCRebateRateModel)
@@ -62,8 +62,8 @@ Partial Public Class ModelDatset
         Dim fiRebateAdapter As FIRebateRateModelTableAdapter = New FIRebateRateModelTableAdapter
         fiRebateAdapter.GetFIRebateRateData(Me.FIRebateRateModel)
 
-        Dim detailProductAdapted As DetailProductModelTableAdapter = New DetailProductModelTableAdapter
-        detailProductAdapted.GetDetailProductData(Me.DetailProductModel)
+        Dim detailProductAdapter As DetailProductModelTableAdapter = New DetailProductModelTableAdapter
+        detailProductAdapter.GetDetailProductData(Me.DetailProductModel)
 
         Dim upcRebateAdapter As UPCRebateRateModelTableAdapter = New UPCRebateRateModelTableAdapter
         upcRebateAdapter.GetUPCRebateRateData(Me.UPCRebateRateModel)
